@@ -25,6 +25,8 @@ Public Class MainForm
         CurrentThread.CurrentUICulture = New CultureInfo(My.Settings.language)
         'This call is required by the designer.
         InitializeComponent()
+        'The add entry form adds new names to the list through this
+        listbox = exelist
         'This is the default starting language
         CurrentThread.CurrentUICulture = CultureInfo.CreateSpecificCulture(My.Settings.language)
         ' Only the exact value "yes" runs the wizard, and it runs modally before the main form
@@ -77,9 +79,9 @@ Public Class MainForm
         If My.Settings.checkupdate = "yes" Then
             Dim filePath As String = Application.StartupPath & "/version.xml"
             Dim updateXMLdoc As XmlDocument
-            Dim FilePathOnSydney As String = "http://updates.example/version.xml"
+            Dim FilePathOnSydney As String = My.Settings.updateserver & "/version.xml"
             ' If the ping fails, the whole update check is skipped silently.
-            If My.Computer.Network.Ping("http://updates.example", 1000) Then
+            If My.Computer.Network.Ping(New Uri(My.Settings.updateserver), 1000) Then
                 My.Computer.Network.DownloadFile(FilePathOnSydney, filePath)
                 updateXMLdoc = New XmlDocument
                 ' With no resolver, loading does not fetch external resources such as a DTD.
@@ -92,7 +94,7 @@ Public Class MainForm
                     Label9.Text = updateXMLdoc.SelectSingleNode("Version/versionumber").InnerText
                     Dialog2.ShowDialog()
                     If Dialog2.DialogResult = Windows.Forms.DialogResult.OK Then
-                        Process.Start("http://updates.example/index.php?option=com_docman&task=cat_view&gid=29&Itemid=30")
+                        Process.Start(My.Settings.updateserver & "/index.php?option=com_docman&task=cat_view&gid=29&Itemid=30")
                     End If
                 End If
                 ' The downloaded version file is only kept while it is compared.

@@ -6,5 +6,10 @@ Public Class wizard1
         Me.Hide()
         wizard2.ShowDialog()
     End Sub
+
+    'Cancel skips the wizard; the main window opens with the settings as they are
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
 End Class
 End Namespace

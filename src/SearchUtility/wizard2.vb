@@ -42,8 +42,12 @@ Public Class wizard2
 
     End Sub
 
+    ''' <summary>
+    ''' Cancel drops a language chosen on this page but not stored with Next, and closes the wizard.
+    ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-
+        My.Settings.Reload()
+        Me.Close()
     End Sub
 
     Private Sub wizard2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

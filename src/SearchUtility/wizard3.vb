@@ -20,6 +20,11 @@ Public Class wizard3
         Application.Restart()
     End Sub
 
+    'Cancel closes the wizard without storing this page's choices
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
     Private Sub monit_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles monit.CheckedChanged
 
     End Sub
