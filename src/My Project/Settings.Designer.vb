@@ -11,6 +11,14 @@ Namespace My
             End Get
         End Property
 
+        'Mono saves a setting that still holds its default value as an empty string. Marking every
+        'value as set before the save keeps the defaults.
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.SettingsSaving
+            For Each value As Global.System.Configuration.SettingsPropertyValue In PropertyValues
+                value.PropertyValue = value.PropertyValue
+            Next
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("en-US")> _
         Public Property language() As String

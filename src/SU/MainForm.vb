@@ -80,9 +80,15 @@ Public Class MainForm
             Dim filePath As String = Application.StartupPath & "/version.xml"
             Dim updateXMLdoc As XmlDocument
             Dim FilePathOnSydney As String = My.Settings.updateserver & "/version.xml"
-            ' If the ping fails, the whole update check is skipped silently.
-            If My.Computer.Network.Ping(New Uri(My.Settings.updateserver), 1000) Then
-                My.Computer.Network.DownloadFile(FilePathOnSydney, filePath)
+            ' If the ping fails or the server does not answer, the whole update check is skipped silently.
+            Dim reached As Boolean
+            Try
+                reached = My.Computer.Network.Ping(New Uri(My.Settings.updateserver), 1000)
+                If reached Then My.Computer.Network.DownloadFile(FilePathOnSydney, filePath)
+            Catch ex As Exception
+                reached = False
+            End Try
+            If reached Then
                 updateXMLdoc = New XmlDocument
                 ' With no resolver, loading does not fetch external resources such as a DTD.
                 updateXMLdoc.XmlResolver = Nothing

@@ -56,7 +56,7 @@ Partial Class settings
         Me.monit.Name = "monit"
         Me.monit.Size = New System.Drawing.Size(200, 17)
         Me.monit.TabIndex = 2
-        Me.monit.Text = "Watch the startup entries"
+        Me.monit.Text = "Watch the startup entries for changes"
         Me.monit.UseVisualStyleBackColor = True
         '
         'autoup
