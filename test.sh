@@ -19,6 +19,6 @@ trap 'kill $xvfb; rm -rf "$work"' EXIT
 sleep 1
 cd "$out"
 status=0
-timeout 900 mono xunit.console.exe Tests.dll -parallel none -noshadow "$@" 2>&1 | tee "$work/log" || status=$?
+timeout 300 mono xunit.console.exe Tests.dll -parallel none -noshadow "$@" 2>&1 | tee "$work/log" || status=$?
 grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*' "$work/log" | awk -F'[:,] *' '{ print $2 - $4 - $6 " passed, " $4 + $6 " failed" }'
 exit $status

@@ -29,6 +29,7 @@ Public MustInherit Class Job
         My.Settings.monitor = "no"
         My.Settings.checkupdate = "no"
         My.Settings.searchengine = "processlibrary.com"
+        My.Settings.updateserver = "http://127.0.0.1:9"
         My.Settings.Save()
         Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("en-US")
     End Sub
@@ -49,7 +50,6 @@ Public MustInherit Class Job
 
     Private Sub pump_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles pump.Tick
         If steps.Count = 0 Then Exit Sub
-        Console.WriteLine("TICK " & steps.Peek().Key.Name & " " & String.Join(";", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & "=" & f.Visible)))
         For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
             Dim open As Form = Application.OpenForms(i)
             'An answer to any Form is meant for Mono's own dialogs: message and file boxes.
@@ -106,10 +106,18 @@ Public MustInherit Class Job
         End Try
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         pump.Stop()
+        CloseAll()
+    End Sub
+
+    'Closes every form, the program's default instances too, as a new start of the program would find them.
+    Protected Shared Sub CloseAll()
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             open.Dispose()
         Next
+        My.Forms.wizard1 = Nothing
+        My.Forms.wizard2 = Nothing
+        My.Forms.wizard3 = Nothing
     End Sub
 End Class
