@@ -10,11 +10,14 @@ Public MustInherit Class Job
     Protected ReadOnly ThisUser As RegistryKey = Registry.CurrentUser.OpenSubKey(RunKey, True)
     Protected ReadOnly AllUsers As RegistryKey = Registry.LocalMachine.OpenSubKey(RunKey, True)
     Protected ReadOnly Backups As String = Path.Combine(Application.StartupPath, "Backups")
-    'What the answers to dialogs threw, such as Application.Restart outside a program of its own.
+    'What the answers to dialogs threw, such as Application.Restart outside a program of its own;
+    'the dialog is then closed.
     Protected ReadOnly Thrown As New List(Of Exception)
     Private ReadOnly steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
     Private WithEvents pump As New Timer With {.Interval = 50}
     Private seen As Form
+    Private idle As Integer
+    Private unanswered As String
 
     Protected Sub New()
         For Each key As RegistryKey In {ThisUser, AllUsers}
@@ -49,7 +52,16 @@ Public MustInherit Class Job
     End Sub
 
     Private Sub pump_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles pump.Tick
-        If steps.Count = 0 Then Exit Sub
+        If steps.Count = 0 Then
+            'A dialog that no step answers is closed after five seconds, and the test fails.
+            Dim waiting As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible And Not TypeOf f Is SU.MainForm)
+            idle = If(waiting Is Nothing, 0, idle + 1)
+            If idle > 100 Then
+                unanswered = waiting.Name
+                waiting.Close()
+            End If
+            Exit Sub
+        End If
         For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
             Dim open As Form = Application.OpenForms(i)
             'An answer to any Form is meant for Mono's own dialogs: message and file boxes.
@@ -69,6 +81,7 @@ Public MustInherit Class Job
                                                            act(open)
                                                        Catch ex As Exception
                                                            Thrown.Add(ex)
+                                                           open.Close()
                                                        End Try
                                                    End Sub))
                 Exit Sub
@@ -109,6 +122,7 @@ Public MustInherit Class Job
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         pump.Stop()
         CloseAll()
+        Assert.True(unanswered Is Nothing, "No answer for " & unanswered)
     End Sub
 
     'Closes every form, the program's default instances too, as a new start of the program would find them.

@@ -21,10 +21,9 @@ Public Class WizardTests
                                              w.autoup.Checked = True
                                              w.Button1.PerformClick()
                                          End Sub)
-        'Application.Restart refuses to restart the test run, so the finished page is closed here.
-        Answer(Of SearchUtility.wizard3)(Sub(w) w.Close())
         Assert.True(Start().Visible)
         Assert.Equal("False,True,False", marks)
+        'Application.Restart refuses to restart the test run, which has no program of its own.
         Assert.Contains("Application.Restart", Thrown.Single().StackTrace)
         My.Settings.Reload()
         Assert.Equal({"nb-NO", "yes", "yes", "no"}, {My.Settings.language, My.Settings.monitor, My.Settings.checkupdate, My.Settings.firstrun})
