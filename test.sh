@@ -8,7 +8,7 @@ if ! command -v mono >/dev/null || ! command -v Xvfb >/dev/null; then
 fi
 dotnet build tests/Tests.vbproj
 out=tests/bin/Debug/net48
-cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* "$out"
+cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$out"
 work=$(mktemp -d)
 export HOME="$work/home" MONO_REGISTRY_PATH="$work/registry" MONO_IOMAP=all DISPLAY=:57
 mkdir -p "$HOME"
