@@ -104,14 +104,13 @@ Public MustInherit Class Job
 
     ''' <summary>
     ''' Mono hands Process.Start an address only when a file of that name exists below the working
-    ''' folder, and then runs it. With such a file for the expected address, act goes through; with
+    ''' folder, and then runs it. With a copy of true at the expected address, act goes through; with
     ''' any other address Process.Start throws.
     ''' </summary>
     Protected Shared Sub Opens(ByVal address As String, ByVal act As Action)
         Dim file As String = Path.Combine(Environment.CurrentDirectory, address)
         Directory.CreateDirectory(Path.GetDirectoryName(file))
-        IO.File.WriteAllText(file, "#!/bin/sh" & vbLf)
-        Process.Start(New ProcessStartInfo("chmod", "+x """ & file & """") With {.UseShellExecute = False}).WaitForExit()
+        IO.File.Copy("/bin/true", file)
         Try
             act()
         Finally
