@@ -9,6 +9,8 @@ Public Class EntryTests
         main.ToolStripButton1.PerformClick()
         Assert.Null(AllUsers.GetValue("AudioTray"))
         Assert.Equal("Updater", Items(main))
+        'Nothing is selected now, so the delete button can't be clicked again.
+        Assert.False(main.ToolStripButton1.Enabled)
         Dim backup As New Xml.XmlDocument
         backup.Load(Path.Combine(Backups, "AudioTray"))
         Assert.Equal("AudioTray", backup.SelectSingleNode("Processdetails/name").InnerText)

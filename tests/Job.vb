@@ -7,8 +7,17 @@ Public MustInherit Class Job
     Implements IDisposable
 
     Protected Const RunKey As String = "Software\Microsoft\Windows\CurrentVersion\Run"
-    Protected ReadOnly ThisUser As RegistryKey = Registry.CurrentUser.OpenSubKey(RunKey, True)
-    Protected ReadOnly AllUsers As RegistryKey = Registry.LocalMachine.OpenSubKey(RunKey, True)
+    'Opened at each use: under Mono, the program's closing of a key ends every other handle to it.
+    Protected ReadOnly Property ThisUser As RegistryKey
+        Get
+            Return Registry.CurrentUser.OpenSubKey(RunKey, True)
+        End Get
+    End Property
+    Protected ReadOnly Property AllUsers As RegistryKey
+        Get
+            Return Registry.LocalMachine.OpenSubKey(RunKey, True)
+        End Get
+    End Property
     Protected ReadOnly Backups As String = Path.Combine(Application.StartupPath, "Backups")
     'What the answers to dialogs threw, such as Application.Restart outside a program of its own;
     'the dialog is then closed.

@@ -61,6 +61,7 @@ Public Class MainForm
         ' Only the first processor's entry is read.
         system_regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0", True) 'This grabs the proccesor name
         Label6.Text = system_regkey.GetValue("ProcessorNameString") 'This grabs the value of the registry address
+        system_regkey.Close()
         'Here i am adding all the values from both registries to the list
         Dim preg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         Dim areg As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
@@ -127,9 +128,10 @@ Public Class MainForm
     Private Sub exelist_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exelist.SelectedIndexChanged
         Dim preg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         Dim areg As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
-        ' The delete and search buttons stay disabled until an entry is selected.
-        ToolStripButton1.Enabled = True
-        ToolStripButton3.Enabled = True
+        ' The delete and search buttons are enabled only while an entry is selected. Deleting,
+        ' refreshing or restoring empties the selection and disables them again.
+        ToolStripButton1.Enabled = exelist.SelectedIndex <> -1
+        ToolStripButton3.Enabled = exelist.SelectedIndex <> -1
         ' The all-users key is checked first. A missing value gives Nothing, which the text box
         ' stores as an empty string, so the test below is true and the per-user key is used. When
         ' a name exists in both keys, the all-users location is shown.
@@ -269,7 +271,9 @@ Public Class MainForm
             End If
             PopupNotifier2.Popup()
             exelist.Items.Clear() 'This clears the whole table
-            ' The class-level keys are reopened, so later ticks compare against these handles.
+            ' The class-level keys are closed and reopened, so later ticks compare against these handles.
+            preg.Close()
+            areg.Close()
             preg = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             areg = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             exelist.Items.AddRange(preg.GetValueNames) 'adds a process
@@ -285,6 +289,8 @@ Public Class MainForm
             End If
             PopupNotifier2.Popup()
             exelist.Items.Clear() 'This clears the whole table
+            preg.Close()
+            areg.Close()
             preg = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             areg = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             exelist.Items.AddRange(preg.GetValueNames) 'adds a process
@@ -295,6 +301,8 @@ Public Class MainForm
     'Refreshes the page manually
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         exelist.Items.Clear() 'This clears the whole table
+        preg.Close()
+        areg.Close()
         preg = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         areg = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         exelist.Items.AddRange(preg.GetValueNames) 'adds a process
@@ -328,6 +336,8 @@ Public Class MainForm
         End If
         ' The list is rebuilt even when the dialog is cancelled.
         exelist.Items.Clear() 'This clears the whole table
+        preg.Close()
+        areg.Close()
         preg = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         areg = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         exelist.Items.AddRange(preg.GetValueNames) 'adds a process
@@ -358,6 +368,8 @@ Public Class MainForm
             System.IO.File.Delete(OpenFileDialog2.FileName)
         End If
         exelist.Items.Clear() 'This clears the whole table
+        preg.Close()
+        areg.Close()
         preg = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         areg = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         exelist.Items.AddRange(preg.GetValueNames) 'adds a process
