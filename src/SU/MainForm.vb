@@ -258,8 +258,8 @@ Public Class MainForm
     'Checks if somethign has been added removed or left the same
     Private Sub mTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mTimer.Tick
         'compares nothing was added or removed then nothing will happen, if numbers differe then it will update the screen
-        If exelist.Items.Count = Val(preg.ValueCount) + Val(areg.ValueCount) Then
-        ElseIf exelist.Items.Count > Val(preg.ValueCount) + Val(areg.ValueCount) Then
+        If exelist.Items.Count = preg.ValueCount + areg.ValueCount Then
+        ElseIf exelist.Items.Count > preg.ValueCount + areg.ValueCount Then
             ' Popup text is only set for en-US and nb-NO. Any other language shows whatever text
             ' was set last, which starts as Nothing.
             If My.Settings.language = "en-US" Then
@@ -279,7 +279,7 @@ Public Class MainForm
             exelist.Items.AddRange(preg.GetValueNames) 'adds a process
             exelist.Items.AddRange(areg.GetValueNames)
             Label1.Text = exelist.Items.Count 'Counts the process list
-        ElseIf exelist.Items.Count < Val(preg.ValueCount) + Val(areg.ValueCount) Then
+        ElseIf exelist.Items.Count < preg.ValueCount + areg.ValueCount Then
             If My.Settings.language = "en-US" Then
                 PopupNotifier2.TitleText = "A process has been addded"
                 PopupNotifier2.ContentText = "Start Up Tuner 2 has detected that a process has been set to automatically start with your computer"
@@ -316,9 +316,6 @@ Public Class MainForm
     End Sub
     Private Sub RestoreBackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreBackupToolStripMenuItem.Click
         OpenFileDialog2.InitialDirectory = Application.StartupPath & "\Backups"
-        ' This holds the all-users key path. A backup whose LocalorGlobal text differs in any way
-        ' from it is restored to the per-user key.
-        Dim A As Object = areg.ToString
         Dim processxml As New XmlDocument
         processxml.XmlResolver = Nothing
         If OpenFileDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -326,7 +323,9 @@ Public Class MainForm
             ' restores a value called Foo.
             Dim name As String = IO.Path.GetFileName(OpenFileDialog2.FileName)
             processxml.Load(OpenFileDialog2.FileName)
-            If processxml.SelectSingleNode("Processdetails/LocalorGlobal").InnerText = A Then
+            ' A backup whose LocalorGlobal text differs in any way from the all-users key path is
+            ' restored to the per-user key.
+            If processxml.SelectSingleNode("Processdetails/LocalorGlobal").InnerText = areg.ToString Then
                 areg.SetValue(name, processxml.SelectSingleNode("Processdetails/location").InnerText)
             Else
                 preg.SetValue(name, processxml.SelectSingleNode("Processdetails/location").InnerText)
@@ -354,13 +353,12 @@ Public Class MainForm
     ''' </summary>
     Private Sub RestoreBackupToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreBackupToolStripMenuItem1.Click
         OpenFileDialog2.InitialDirectory = Application.StartupPath & "\Backups"
-        Dim A As Object = areg.ToString
         Dim processxml As New XmlDocument
         processxml.XmlResolver = Nothing
         If OpenFileDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim name As String = IO.Path.GetFileName(OpenFileDialog2.FileName)
             processxml.Load(OpenFileDialog2.FileName)
-            If processxml.SelectSingleNode("Processdetails/LocalorGlobal").InnerText = A Then
+            If processxml.SelectSingleNode("Processdetails/LocalorGlobal").InnerText = areg.ToString Then
                 areg.SetValue(name, processxml.SelectSingleNode("Processdetails/location").InnerText)
             Else
                 preg.SetValue(name, processxml.SelectSingleNode("Processdetails/location").InnerText)
