@@ -1,5 +1,5 @@
 Namespace My
-    'The start: the compiler supplies Sub Main for MyType WindowsForms, and this makes MainForm the main form.
+    'The compiler supplies Sub Main for MyType WindowsForms, and this makes MainForm the main form.
     Partial Friend Class MyApplication
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Public Sub New()
