@@ -1,5 +1,5 @@
 Public Class EntryTests
-    Inherits Job
+    Inherits ProgramTest
 
     <Fact>
     Public Sub DisableWithBackupWritesItAndRemovesTheEntry()

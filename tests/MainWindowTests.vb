@@ -1,5 +1,5 @@
 Public Class MainWindowTests
-    Inherits Job
+    Inherits ProgramTest
 
     <Fact>
     Public Sub StartListsBothKeysAndTheComputer()

@@ -1,5 +1,5 @@
 Public Class MonitorTests
-    Inherits Job
+    Inherits ProgramTest
 
     'Starts with monitoring on, changes the Run keys, and waits for the timer to see it.
     Private Function Watch(ByVal change As Action) As SU.MainForm

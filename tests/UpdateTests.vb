@@ -1,5 +1,5 @@
 Public Class UpdateTests
-    Inherits Job
+    Inherits ProgramTest
 
     Private ReadOnly server As New Net.HttpListener
     Private version As String

@@ -1,5 +1,5 @@
 Public Class WizardTests
-    Inherits Job
+    Inherits ProgramTest
 
     Public Sub New()
         My.Settings.firstrun = "yes"

@@ -3,7 +3,7 @@
 ''' all users), the default settings with the wizard already run, and closes every form it opened.
 ''' The test run gives the program its own Mono registry and home folder (test.sh).
 ''' </summary>
-Public MustInherit Class Job
+Public MustInherit Class ProgramTest
     Implements IDisposable
 
     Protected Const RunKey As String = "Software\Microsoft\Windows\CurrentVersion\Run"
